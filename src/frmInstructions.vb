@@ -21,8 +21,8 @@ Public Class frmInstructions
     ''' <summary>
     ''' Loaded when the form is constructed, so a missing GIF throws FileNotFoundException then.
     ''' </summary>
-    Private imgLeft As Image = Image.FromFile(Application.StartupPath & "\piganim.gif")
-    Private imgRight As Image = Image.FromFile(Application.StartupPath & "\pigrightanim.gif")
+    Private imgLeft As Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "piganim.gif"))
+    Private imgRight As Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "pigrightanim.gif"))
     Private direction As Integer = -1
     ''' <summary>
     ''' Ticks left before a hidden pig reappears; 0 means visible.
@@ -33,7 +33,7 @@ Public Class frmInstructions
     Private Function PlayWaveSound(ByVal soundName As String)
 
 
-        Dim strSoundName As String = Application.StartupPath & "\" & soundName
+        Dim strSoundName As String = IO.Path.Combine(Application.StartupPath, soundName)
         ' ASYNC returns at once so the animation keeps running; NODEFAULT stays silent if the file
         ' is absent.
         Dim uFlags As Integer = SND_ASYNC Or SND_NODEFAULT

@@ -8,6 +8,9 @@ Module Tests
 
     Sub Main()
         Run("About shows its pictures and icon from its resources", AddressOf AboutShowsPicturesAndIcon)
+        Run("a shot pig hides, and shows again after 50 ticks", AddressOf ShotPigHidesForFiftyTicks)
+        Run("a miss leaves the pig as it is", AddressOf MissLeavesThePig)
+        Run("the pig walks 2 px a tick and turns at each edge", AddressOf PigWalksAndTurns)
         Console.WriteLine(passed & " passed, " & failed & " failed")
         If failed > 0 Then Environment.Exit(1)
     End Sub
@@ -23,6 +26,11 @@ Module Tests
         End Try
     End Sub
 
+    'Raises an event through the control's or timer's protected On... method, as a click or a tick would.
+    Private Sub Raise(ByVal target As Object, ByVal method As String)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
     Private Sub Check(ByVal condition As Boolean, ByVal what As String)
         If Not condition Then Throw New Exception(what)
     End Sub
@@ -34,5 +42,55 @@ Module Tests
         Check(form.picLORVIVIOLogo.Image IsNot Nothing, "picLORVIVIOLogo has no image")
         Check(form.Icon.ToBitmap().GetPixel(8, 8).ToArgb() = Color.White.ToArgb(), "the icon is not the blank one of the resources")
         form.Dispose()
+    End Sub
+
+    'How to Play, shown as the program shows it; its timer is stopped, so the test gives each tick.
+    Private Function ShowInstructions() As frmInstructions
+        Dim form As New frmInstructions
+        form.Show()
+        form.Timer1.Enabled = False
+        Return form
+    End Function
+
+    Private Sub ShotPigHidesForFiftyTicks()
+        Dim form As frmInstructions = ShowInstructions()
+        Raise(form.picPig, "OnClick")
+        Check(Not form.picPig.Visible, "the shot pig is still visible")
+        For tick As Integer = 1 To 49
+            Raise(form.Timer1, "OnTick")
+        Next
+        Check(Not form.picPig.Visible, "the pig is back before 50 ticks")
+        Raise(form.Timer1, "OnTick")
+        Check(form.picPig.Visible, "the pig is not back after 50 ticks")
+        form.Close()
+    End Sub
+
+    Private Sub MissLeavesThePig()
+        Dim form As frmInstructions = ShowInstructions()
+        Raise(form, "OnClick")
+        Raise(form.Label3, "OnClick")
+        Raise(form.Timer1, "OnTick")
+        Check(form.picPig.Visible, "a miss hid the pig")
+        form.Close()
+    End Sub
+
+    Private Sub PigWalksAndTurns()
+        Dim form As frmInstructions = ShowInstructions()
+        Dim facingLeft As Image = form.picPig.Image
+        Dim start As Integer = form.picPig.Left
+        Raise(form.Timer1, "OnTick")
+        Check(form.picPig.Left = start - 2, "the pig did not walk 2 px left")
+        Do While form.picPig.Image Is facingLeft And form.picPig.Left > -10
+            Raise(form.Timer1, "OnTick")
+        Loop
+        Dim turn As Integer = form.picPig.Left
+        Check(turn < 0 And turn >= -2 And form.picPig.Image IsNot facingLeft, "the pig did not turn right at the left edge")
+        Raise(form.Timer1, "OnTick")
+        Check(form.picPig.Left = turn + 2, "the pig did not walk 2 px right")
+        Do While form.picPig.Image IsNot facingLeft And form.picPig.Left < form.Width
+            Raise(form.Timer1, "OnTick")
+        Loop
+        Check(form.picPig.Image Is facingLeft And form.picPig.Left > form.Width - form.picPig.Width, "the pig did not turn left at the right edge")
+        form.Close()
     End Sub
 End Module
