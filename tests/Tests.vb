@@ -11,6 +11,8 @@ Module Tests
         Run("a shot pig hides, and shows again after 50 ticks", AddressOf ShotPigHidesForFiftyTicks)
         Run("a miss leaves the pig as it is", AddressOf MissLeavesThePig)
         Run("the pig walks 2 px a tick and turns at each edge", AddressOf PigWalksAndTurns)
+        Run("the table shows the loaded scores in their ranks", AddressOf TableShowsLoadedScores)
+        Run("loading stops after ten entries", AddressOf LoadingStopsAfterTen)
         Console.WriteLine(passed & " passed, " & failed & " failed")
         If failed > 0 Then Environment.Exit(1)
     End Sub
@@ -92,5 +94,32 @@ Module Tests
         Loop
         Check(form.picPig.Image Is facingLeft And form.picPig.Left > form.Width - form.picPig.Width, "the pig did not turn left at the right edge")
         form.Close()
+    End Sub
+
+    'Loads highScores as the start does, from a file of these lines.
+    Private Sub LoadScores(ByVal lines As String)
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, lines)
+        LoadHighScores(path)
+        IO.File.Delete(path)
+    End Sub
+
+    Private Sub TableShowsLoadedScores()
+        LoadScores("""Ann"",1500,4" & vbCrLf & """Bob"",900,2" & vbCrLf & """Cy"",0,0" & vbCrLf)
+        Dim form As New frmScores
+        form.Show()
+        Check(form.lblName1.Text = "Ann" And form.lblScore1.Text = "1500" And form.lblLevel1.Text = "4", "rank 1 is not Ann, 1500, 4")
+        Check(form.lblName2.Text = "Bob" And form.lblScore2.Text = "900" And form.lblLevel2.Text = "2", "rank 2 is not Bob, 900, 2")
+        Check(form.lblName3.Text = "Cy" And form.lblScore3.Text = "" And form.lblLevel3.Text = "", "the unplayed rank 3 is not Cy with blank score and level")
+        form.Close()
+    End Sub
+
+    Private Sub LoadingStopsAfterTen()
+        Dim lines As String = ""
+        For rank As Integer = 1 To 11
+            lines = lines & """P" & rank & """," & (1200 - rank * 100) & ",1" & vbCrLf
+        Next
+        LoadScores(lines)
+        Check(highScores(10).Name = "P10" And highScores(10).Score = 200, "rank 10 is not the tenth entry")
     End Sub
 End Module
