@@ -82,16 +82,18 @@ Module Tests
         Dim start As Integer = form.picPig.Left
         Raise(form.Timer1, "OnTick")
         Check(form.picPig.Left = start - 2, "the pig did not walk 2 px left")
-        Do While form.picPig.Image Is facingLeft And form.picPig.Left > -10
+        For tick As Integer = 1 To 1000
+            If form.picPig.Image IsNot facingLeft Then Exit For
             Raise(form.Timer1, "OnTick")
-        Loop
+        Next
         Dim turn As Integer = form.picPig.Left
         Check(turn < 0 And turn >= -2 And form.picPig.Image IsNot facingLeft, "the pig did not turn right at the left edge")
         Raise(form.Timer1, "OnTick")
         Check(form.picPig.Left = turn + 2, "the pig did not walk 2 px right")
-        Do While form.picPig.Image IsNot facingLeft And form.picPig.Left < form.Width
+        For tick As Integer = 1 To 1000
+            If form.picPig.Image Is facingLeft Then Exit For
             Raise(form.Timer1, "OnTick")
-        Loop
+        Next
         Check(form.picPig.Image Is facingLeft And form.picPig.Left > form.Width - form.picPig.Width, "the pig did not turn left at the right edge")
         form.Close()
     End Sub
