@@ -7,7 +7,7 @@
 int sndPlaySoundA(const char *lpszSound, unsigned int fuSound)
 {
     int found = lpszSound != NULL && access(lpszSound, R_OK) == 0;
-    printf("sndPlaySound: %s (%s)\n", lpszSound ? lpszSound : "(none)", found ? "played" : "not found");
+    printf("sndPlaySound: %s (%s)\n", lpszSound ? lpszSound : "(none)", found ? "found" : "not found");
     fflush(stdout);
     return found;
 }
