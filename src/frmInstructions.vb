@@ -17,7 +17,7 @@ Public Class frmInstructions
 
     'Sound initializer
     Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" _
-    (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
+    (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
     ''' <summary>
     ''' Loaded when the form is constructed, so a missing GIF throws FileNotFoundException then.
     ''' </summary>
