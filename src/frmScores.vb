@@ -58,13 +58,11 @@ Public Class frmScores
         ' highScores must hold entries at 1 through 10, and rank n shows highScores(n), so the
         ' list must already be ordered best first.
         For n = 1 To 10
-            Dim x As Integer = n
-            names(n).Text = highScores(x).Name
+            names(n).Text = highScores(n).Name
             'if the score's actually been played, as opposed to having no score, show score and level
-            If Not highScores(x).Score = 0 Then
-                ' A zero score marks an unplayed entry, so its score and level labels stay blank.
-                scores(n).Text = highScores(x).Score.ToString
-                levels(n).Text = highScores(x).Level.ToString
+            If Not highScores(n).Score = 0 Then
+                scores(n).Text = highScores(n).Score.ToString
+                levels(n).Text = highScores(n).Level.ToString
             End If
         Next n
 
