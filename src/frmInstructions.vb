@@ -91,7 +91,7 @@ Public Class frmInstructions
     ''' <summary>
     ''' Every click that misses the pig plays the ricochet.
     ''' </summary>
-    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click, _
+    Private Sub Miss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click, _
     PictureBox1.Click, Label1.Click, Label2.Click, _
     MyBase.Click
 
